@@ -1,6 +1,1009 @@
 Partial Class frmMain
     Inherits System.Windows.Forms.Form
 
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        InitializeComponentPart1()
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+        InitializeComponentPart5()
+    End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart1()
+        Me.components = New System.ComponentModel.Container()
+        Me.Panel32 = New System.Windows.Forms.Panel()
+        Me.lblMovimiento = New System.Windows.Forms.Label()
+        Me.picLogoTelsaRex = New System.Windows.Forms.PictureBox()
+        Me.btnCerrar2 = New System.Windows.Forms.Button()
+        Me.btnMinimizar2 = New System.Windows.Forms.Button()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.cmbTipoEntrada1 = New System.Windows.Forms.ComboBox()
+        Me.nudRemaEntrada1 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseEntrada1 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenEntrada1 = New System.Windows.Forms.RadioButton()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.nudTempoEntrada1 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseSalida1 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenSalida1 = New System.Windows.Forms.RadioButton()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.nudTiempoSalida1 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.nudUmbralMinV5 = New System.Windows.Forms.NumericUpDown()
+        Me.nudUmbralMaxV5 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseEntrada4 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenEntrada4 = New System.Windows.Forms.RadioButton()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.nudTempoEntrada4 = New System.Windows.Forms.NumericUpDown()
+        Me.nudRemaEntrada4 = New System.Windows.Forms.NumericUpDown()
+        Me.cmbTipoEntrada4 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox5 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseEntrada6 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenEntrada6 = New System.Windows.Forms.RadioButton()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.nudTempoEntrada6 = New System.Windows.Forms.NumericUpDown()
+        Me.nudRemaEntrada6 = New System.Windows.Forms.NumericUpDown()
+        Me.cmbTipoEntrada6 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox6 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseEntrada2 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenEntrada2 = New System.Windows.Forms.RadioButton()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.nudTempoEntrada2 = New System.Windows.Forms.NumericUpDown()
+        Me.nudRemaEntrada2 = New System.Windows.Forms.NumericUpDown()
+        Me.cmbTipoEntrada2 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox7 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseEntrada5 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenEntrada5 = New System.Windows.Forms.RadioButton()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.nudTempoEntrada5 = New System.Windows.Forms.NumericUpDown()
+        Me.nudRemaEntrada5 = New System.Windows.Forms.NumericUpDown()
+        Me.cmbTipoEntrada5 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox8 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseEntrada3 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenEntrada3 = New System.Windows.Forms.RadioButton()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.nudTempoEntrada3 = New System.Windows.Forms.NumericUpDown()
+        Me.nudRemaEntrada3 = New System.Windows.Forms.NumericUpDown()
+        Me.cmbTipoEntrada3 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox9 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseSalida4 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenSalida4 = New System.Windows.Forms.RadioButton()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.nudTiempoSalida4 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox10 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseSalida7 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenSalida7 = New System.Windows.Forms.RadioButton()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.nudTiempoSalida7 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox11 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseSalida10 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenSalida10 = New System.Windows.Forms.RadioButton()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.nudTiempoSalida10 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox12 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseSalida3 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenSalida3 = New System.Windows.Forms.RadioButton()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.nudTiempoSalida3 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox13 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseSalida6 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenSalida6 = New System.Windows.Forms.RadioButton()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.nudTiempoSalida6 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox14 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseSalida2 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenSalida2 = New System.Windows.Forms.RadioButton()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.nudTiempoSalida2 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox15 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseSalida5 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenSalida5 = New System.Windows.Forms.RadioButton()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.nudTiempoSalida5 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox16 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseSalida8 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenSalida8 = New System.Windows.Forms.RadioButton()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.nudTiempoSalida8 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox17 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseSalida15 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenSalida15 = New System.Windows.Forms.RadioButton()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.nudTiempoSalida15 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox18 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseSalida9 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenSalida9 = New System.Windows.Forms.RadioButton()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.nudTiempoSalida9 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox19 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseSalida16 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenSalida16 = New System.Windows.Forms.RadioButton()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.nudTiempoSalida16 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox20 = New System.Windows.Forms.GroupBox()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.nudUmbralMinV1 = New System.Windows.Forms.NumericUpDown()
+        Me.nudUmbralMaxV1 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox21 = New System.Windows.Forms.GroupBox()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.nudUmbralMinV8 = New System.Windows.Forms.NumericUpDown()
+        Me.nudUmbralMaxV8 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox22 = New System.Windows.Forms.GroupBox()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.Label38 = New System.Windows.Forms.Label()
+        Me.nudUmbralMinI6 = New System.Windows.Forms.NumericUpDown()
+        Me.nudUmbralMaxI6 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox23 = New System.Windows.Forms.GroupBox()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.nudUmbralMinVbat = New System.Windows.Forms.NumericUpDown()
+        Me.nudUmbralMaxVBat = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox24 = New System.Windows.Forms.GroupBox()
+        Me.Label41 = New System.Windows.Forms.Label()
+        Me.Label42 = New System.Windows.Forms.Label()
+        Me.nudUmbralMinI5 = New System.Windows.Forms.NumericUpDown()
+        Me.nudUmbralMaxI5 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox25 = New System.Windows.Forms.GroupBox()
+        Me.Label43 = New System.Windows.Forms.Label()
+        Me.Label44 = New System.Windows.Forms.Label()
+        Me.nudUmbralMinV6 = New System.Windows.Forms.NumericUpDown()
+        Me.nudUmbralMaxV6 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox26 = New System.Windows.Forms.GroupBox()
+        Me.Label45 = New System.Windows.Forms.Label()
+        Me.Label46 = New System.Windows.Forms.Label()
+        Me.nudUmbralMinI1 = New System.Windows.Forms.NumericUpDown()
+        Me.nudUmbralMaxI1 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox27 = New System.Windows.Forms.GroupBox()
+        Me.Label47 = New System.Windows.Forms.Label()
+        Me.Label48 = New System.Windows.Forms.Label()
+        Me.nudUmbralMinI7 = New System.Windows.Forms.NumericUpDown()
+        Me.nudUmbralMaxI7 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox28 = New System.Windows.Forms.GroupBox()
+        Me.Label49 = New System.Windows.Forms.Label()
+        Me.Label50 = New System.Windows.Forms.Label()
+        Me.nudUmbralMinI8 = New System.Windows.Forms.NumericUpDown()
+        Me.nudUmbralMaxI8 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox29 = New System.Windows.Forms.GroupBox()
+        Me.Label51 = New System.Windows.Forms.Label()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.nudUmbralMinV7 = New System.Windows.Forms.NumericUpDown()
+        Me.nudUmbralMaxV7 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox30 = New System.Windows.Forms.GroupBox()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.nudUmbralMinV2 = New System.Windows.Forms.NumericUpDown()
+        Me.nudUmbralMaxV2 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox31 = New System.Windows.Forms.GroupBox()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.Label56 = New System.Windows.Forms.Label()
+        Me.nudUmbralMinV3 = New System.Windows.Forms.NumericUpDown()
+        Me.nudUmbralMaxV3 = New System.Windows.Forms.NumericUpDown()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.TabPage2 = New System.Windows.Forms.TabPage()
+        Me.TabPage3 = New System.Windows.Forms.TabPage()
+        Me.btnLeer = New System.Windows.Forms.Button()
+        Me.btnEscribir = New System.Windows.Forms.Button()
+        Me.cmbPuertosCom = New System.Windows.Forms.ComboBox()
+        Me.lnkPuertos = New System.Windows.Forms.LinkLabel()
+        Me.ComActivo = New System.IO.Ports.SerialPort(Me.components)
+        Me.pbarEstado = New System.Windows.Forms.ProgressBar()
+        Me.GroupBox41 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseEntrada16 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenEntrada16 = New System.Windows.Forms.RadioButton()
+        Me.Label84 = New System.Windows.Forms.Label()
+        Me.Label85 = New System.Windows.Forms.Label()
+        Me.Label86 = New System.Windows.Forms.Label()
+        Me.nudTempoEntrada16 = New System.Windows.Forms.NumericUpDown()
+        Me.nudRemaEntrada16 = New System.Windows.Forms.NumericUpDown()
+        Me.cmbTipoEntrada16 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox37 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseEntrada12 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenEntrada12 = New System.Windows.Forms.RadioButton()
+        Me.Label72 = New System.Windows.Forms.Label()
+        Me.Label73 = New System.Windows.Forms.Label()
+        Me.Label74 = New System.Windows.Forms.Label()
+        Me.nudTempoEntrada12 = New System.Windows.Forms.NumericUpDown()
+        Me.nudRemaEntrada12 = New System.Windows.Forms.NumericUpDown()
+        Me.cmbTipoEntrada12 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox33 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseEntrada8 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenEntrada8 = New System.Windows.Forms.RadioButton()
+        Me.Label60 = New System.Windows.Forms.Label()
+        Me.Label61 = New System.Windows.Forms.Label()
+        Me.Label62 = New System.Windows.Forms.Label()
+        Me.nudTempoEntrada8 = New System.Windows.Forms.NumericUpDown()
+        Me.nudRemaEntrada8 = New System.Windows.Forms.NumericUpDown()
+        Me.cmbTipoEntrada8 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox40 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseEntrada13 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenEntrada13 = New System.Windows.Forms.RadioButton()
+        Me.Label81 = New System.Windows.Forms.Label()
+        Me.Label82 = New System.Windows.Forms.Label()
+        Me.Label83 = New System.Windows.Forms.Label()
+        Me.nudTempoEntrada13 = New System.Windows.Forms.NumericUpDown()
+        Me.nudRemaEntrada13 = New System.Windows.Forms.NumericUpDown()
+        Me.cmbTipoEntrada13 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox36 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseEntrada9 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenEntrada9 = New System.Windows.Forms.RadioButton()
+        Me.Label69 = New System.Windows.Forms.Label()
+        Me.Label70 = New System.Windows.Forms.Label()
+        Me.Label71 = New System.Windows.Forms.Label()
+        Me.nudTempoEntrada9 = New System.Windows.Forms.NumericUpDown()
+        Me.nudRemaEntrada9 = New System.Windows.Forms.NumericUpDown()
+        Me.cmbTipoEntrada9 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox39 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseEntrada14 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenEntrada14 = New System.Windows.Forms.RadioButton()
+        Me.Label78 = New System.Windows.Forms.Label()
+        Me.Label79 = New System.Windows.Forms.Label()
+        Me.Label80 = New System.Windows.Forms.Label()
+        Me.nudTempoEntrada14 = New System.Windows.Forms.NumericUpDown()
+        Me.nudRemaEntrada14 = New System.Windows.Forms.NumericUpDown()
+        Me.cmbTipoEntrada14 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox35 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseEntrada10 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenEntrada10 = New System.Windows.Forms.RadioButton()
+        Me.Label66 = New System.Windows.Forms.Label()
+        Me.Label67 = New System.Windows.Forms.Label()
+        Me.Label68 = New System.Windows.Forms.Label()
+        Me.nudTempoEntrada10 = New System.Windows.Forms.NumericUpDown()
+        Me.nudRemaEntrada10 = New System.Windows.Forms.NumericUpDown()
+        Me.cmbTipoEntrada10 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox38 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseEntrada15 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenEntrada15 = New System.Windows.Forms.RadioButton()
+        Me.Label75 = New System.Windows.Forms.Label()
+        Me.Label76 = New System.Windows.Forms.Label()
+        Me.Label77 = New System.Windows.Forms.Label()
+        Me.nudTempoEntrada15 = New System.Windows.Forms.NumericUpDown()
+        Me.nudRemaEntrada15 = New System.Windows.Forms.NumericUpDown()
+        Me.cmbTipoEntrada15 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox34 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseEntrada11 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenEntrada11 = New System.Windows.Forms.RadioButton()
+        Me.Label63 = New System.Windows.Forms.Label()
+        Me.Label64 = New System.Windows.Forms.Label()
+        Me.Label65 = New System.Windows.Forms.Label()
+        Me.nudTempoEntrada11 = New System.Windows.Forms.NumericUpDown()
+        Me.nudRemaEntrada11 = New System.Windows.Forms.NumericUpDown()
+        Me.cmbTipoEntrada11 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox32 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseEntrada7 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenEntrada7 = New System.Windows.Forms.RadioButton()
+        Me.Label57 = New System.Windows.Forms.Label()
+        Me.Label58 = New System.Windows.Forms.Label()
+        Me.Label59 = New System.Windows.Forms.Label()
+        Me.nudTempoEntrada7 = New System.Windows.Forms.NumericUpDown()
+        Me.nudRemaEntrada7 = New System.Windows.Forms.NumericUpDown()
+        Me.cmbTipoEntrada7 = New System.Windows.Forms.ComboBox()
+        Me.GroupBox47 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseSalida17 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenSalida17 = New System.Windows.Forms.RadioButton()
+        Me.Label92 = New System.Windows.Forms.Label()
+        Me.nudTiempoSalida17 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox43 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseSalida11 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenSalida11 = New System.Windows.Forms.RadioButton()
+        Me.Label88 = New System.Windows.Forms.Label()
+        Me.nudTiempoSalida11 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox46 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseSalida13 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenSalida13 = New System.Windows.Forms.RadioButton()
+        Me.Label91 = New System.Windows.Forms.Label()
+        Me.nudTiempoSalida13 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox44 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseSalida14 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenSalida14 = New System.Windows.Forms.RadioButton()
+        Me.Label89 = New System.Windows.Forms.Label()
+        Me.nudTiempoSalida14 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox42 = New System.Windows.Forms.GroupBox()
+        Me.rbnCloseSalida12 = New System.Windows.Forms.RadioButton()
+        Me.rbnOpenSalida12 = New System.Windows.Forms.RadioButton()
+        Me.Label87 = New System.Windows.Forms.Label()
+        Me.nudTiempoSalida12 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox45 = New System.Windows.Forms.GroupBox()
+        Me.Label90 = New System.Windows.Forms.Label()
+        Me.Label93 = New System.Windows.Forms.Label()
+        Me.nudUmbralMinV4 = New System.Windows.Forms.NumericUpDown()
+        Me.nudUmbralMaxV4 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox49 = New System.Windows.Forms.GroupBox()
+        Me.Label96 = New System.Windows.Forms.Label()
+        Me.Label97 = New System.Windows.Forms.Label()
+        Me.nudUmbralMinI3 = New System.Windows.Forms.NumericUpDown()
+        Me.nudUmbralMaxI3 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox48 = New System.Windows.Forms.GroupBox()
+        Me.Label94 = New System.Windows.Forms.Label()
+        Me.Label95 = New System.Windows.Forms.Label()
+        Me.nudUmbralMinI2 = New System.Windows.Forms.NumericUpDown()
+        Me.nudUmbralMaxI2 = New System.Windows.Forms.NumericUpDown()
+        Me.Label98 = New System.Windows.Forms.Label()
+        Me.nudOffsetV1 = New System.Windows.Forms.NumericUpDown()
+        Me.nudFactorV1 = New System.Windows.Forms.NumericUpDown()
+        Me.Label107 = New System.Windows.Forms.Label()
+        Me.nudOffsetV5 = New System.Windows.Forms.NumericUpDown()
+        Me.nudFactorV5 = New System.Windows.Forms.NumericUpDown()
+        Me.Label113 = New System.Windows.Forms.Label()
+        Me.nudOffsetV8 = New System.Windows.Forms.NumericUpDown()
+        Me.nudFactorV8 = New System.Windows.Forms.NumericUpDown()
+        Me.Label123 = New System.Windows.Forms.Label()
+        Me.nudOffsetI6 = New System.Windows.Forms.NumericUpDown()
+        Me.nudFactorI6 = New System.Windows.Forms.NumericUpDown()
+        Me.nudOffsetVbat = New System.Windows.Forms.NumericUpDown()
+        Me.nudFactorVbat = New System.Windows.Forms.NumericUpDown()
+        Me.Label121 = New System.Windows.Forms.Label()
+        Me.nudOffsetI5 = New System.Windows.Forms.NumericUpDown()
+        Me.nudFactorI5 = New System.Windows.Forms.NumericUpDown()
+        Me.Label109 = New System.Windows.Forms.Label()
+        Me.nudOffsetV6 = New System.Windows.Forms.NumericUpDown()
+        Me.nudFactorV6 = New System.Windows.Forms.NumericUpDown()
+        Me.Label115 = New System.Windows.Forms.Label()
+        Me.nudOffsetI1 = New System.Windows.Forms.NumericUpDown()
+        Me.nudFactorI1 = New System.Windows.Forms.NumericUpDown()
+        Me.Label125 = New System.Windows.Forms.Label()
+        Me.nudOffsetI7 = New System.Windows.Forms.NumericUpDown()
+        Me.nudFactorI7 = New System.Windows.Forms.NumericUpDown()
+        Me.Label127 = New System.Windows.Forms.Label()
+        Me.nudOffsetI8 = New System.Windows.Forms.NumericUpDown()
+        Me.nudFactorI8 = New System.Windows.Forms.NumericUpDown()
+        Me.Label111 = New System.Windows.Forms.Label()
+        Me.nudOffsetV7 = New System.Windows.Forms.NumericUpDown()
+        Me.nudFactorV7 = New System.Windows.Forms.NumericUpDown()
+        Me.Label101 = New System.Windows.Forms.Label()
+        Me.nudOffsetV2 = New System.Windows.Forms.NumericUpDown()
+        Me.nudFactorV2 = New System.Windows.Forms.NumericUpDown()
+        Me.Label103 = New System.Windows.Forms.Label()
+        Me.nudOffsetV3 = New System.Windows.Forms.NumericUpDown()
+        Me.nudFactorV3 = New System.Windows.Forms.NumericUpDown()
+        Me.Label105 = New System.Windows.Forms.Label()
+        Me.nudOffsetV4 = New System.Windows.Forms.NumericUpDown()
+        Me.nudFactorV4 = New System.Windows.Forms.NumericUpDown()
+        Me.Label119 = New System.Windows.Forms.Label()
+        Me.nudOffsetI3 = New System.Windows.Forms.NumericUpDown()
+        Me.nudFactorI3 = New System.Windows.Forms.NumericUpDown()
+        Me.Label117 = New System.Windows.Forms.Label()
+        Me.nudOffsetI2 = New System.Windows.Forms.NumericUpDown()
+        Me.nudFactorI2 = New System.Windows.Forms.NumericUpDown()
+        Me.Panel32.SuspendLayout()
+        CType(Me.picLogoTelsaRex, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudRemaEntrada1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox1.SuspendLayout()
+        CType(Me.nudTempoEntrada1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox2.SuspendLayout()
+        CType(Me.nudTiempoSalida1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox3.SuspendLayout()
+        CType(Me.nudOffsetV5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudFactorV5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMinV5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMaxV5, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox4.SuspendLayout()
+        CType(Me.nudTempoEntrada4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudRemaEntrada4, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox5.SuspendLayout()
+        CType(Me.nudTempoEntrada6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudRemaEntrada6, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox6.SuspendLayout()
+        CType(Me.nudTempoEntrada2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudRemaEntrada2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox7.SuspendLayout()
+        CType(Me.nudTempoEntrada5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudRemaEntrada5, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox8.SuspendLayout()
+        CType(Me.nudTempoEntrada3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudRemaEntrada3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox9.SuspendLayout()
+        CType(Me.nudTiempoSalida4, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox10.SuspendLayout()
+        CType(Me.nudTiempoSalida7, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox11.SuspendLayout()
+        CType(Me.nudTiempoSalida10, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox12.SuspendLayout()
+        CType(Me.nudTiempoSalida3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox13.SuspendLayout()
+        CType(Me.nudTiempoSalida6, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox14.SuspendLayout()
+        CType(Me.nudTiempoSalida2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox15.SuspendLayout()
+        CType(Me.nudTiempoSalida5, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox16.SuspendLayout()
+        CType(Me.nudTiempoSalida8, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox17.SuspendLayout()
+        CType(Me.nudTiempoSalida15, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox18.SuspendLayout()
+        CType(Me.nudTiempoSalida9, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox19.SuspendLayout()
+        CType(Me.nudTiempoSalida16, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox20.SuspendLayout()
+        CType(Me.nudOffsetV1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudFactorV1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMinV1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMaxV1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox21.SuspendLayout()
+        CType(Me.nudOffsetV8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudFactorV8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMinV8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMaxV8, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox22.SuspendLayout()
+        CType(Me.nudOffsetI6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudFactorI6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMinI6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMaxI6, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox23.SuspendLayout()
+        CType(Me.nudOffsetVbat, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudFactorVbat, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMinVbat, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMaxVBat, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox24.SuspendLayout()
+        CType(Me.nudOffsetI5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudFactorI5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMinI5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMaxI5, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox25.SuspendLayout()
+        CType(Me.nudOffsetV6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudFactorV6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMinV6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMaxV6, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox26.SuspendLayout()
+        CType(Me.nudOffsetI1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudFactorI1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMinI1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMaxI1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox27.SuspendLayout()
+        CType(Me.nudOffsetI7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudFactorI7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMinI7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMaxI7, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox28.SuspendLayout()
+        CType(Me.nudOffsetI8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudFactorI8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMinI8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMaxI8, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox29.SuspendLayout()
+        CType(Me.nudOffsetV7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudFactorV7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMinV7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMaxV7, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox30.SuspendLayout()
+        CType(Me.nudOffsetV2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudFactorV2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMinV2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMaxV2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox31.SuspendLayout()
+        CType(Me.nudOffsetV3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudFactorV3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMinV3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMaxV3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabControl1.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        Me.GroupBox41.SuspendLayout()
+        CType(Me.nudTempoEntrada16, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudRemaEntrada16, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox37.SuspendLayout()
+        CType(Me.nudTempoEntrada12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudRemaEntrada12, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox33.SuspendLayout()
+        CType(Me.nudTempoEntrada8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudRemaEntrada8, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox40.SuspendLayout()
+        CType(Me.nudTempoEntrada13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudRemaEntrada13, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox36.SuspendLayout()
+        CType(Me.nudTempoEntrada9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudRemaEntrada9, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox39.SuspendLayout()
+        CType(Me.nudTempoEntrada14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudRemaEntrada14, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox35.SuspendLayout()
+        CType(Me.nudTempoEntrada10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudRemaEntrada10, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox38.SuspendLayout()
+        CType(Me.nudTempoEntrada15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudRemaEntrada15, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox34.SuspendLayout()
+        CType(Me.nudTempoEntrada11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudRemaEntrada11, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox32.SuspendLayout()
+        CType(Me.nudTempoEntrada7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudRemaEntrada7, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage2.SuspendLayout()
+        Me.GroupBox47.SuspendLayout()
+        CType(Me.nudTiempoSalida17, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox43.SuspendLayout()
+        CType(Me.nudTiempoSalida11, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox46.SuspendLayout()
+        CType(Me.nudTiempoSalida13, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox44.SuspendLayout()
+        CType(Me.nudTiempoSalida14, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox42.SuspendLayout()
+        CType(Me.nudTiempoSalida12, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage3.SuspendLayout()
+        Me.GroupBox45.SuspendLayout()
+        CType(Me.nudOffsetV4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudFactorV4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMinV4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMaxV4, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox49.SuspendLayout()
+        CType(Me.nudOffsetI3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudFactorI3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMinI3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMaxI3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox48.SuspendLayout()
+        CType(Me.nudOffsetI2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudFactorI2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMinI2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudUmbralMaxI2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Panel32
+        '
+        Me.Panel32.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(74, Byte), Integer), CType(CType(108, Byte), Integer))
+        Me.Panel32.Controls.Add(Me.lblMovimiento)
+        Me.Panel32.Controls.Add(Me.picLogoTelsaRex)
+        Me.Panel32.Controls.Add(Me.btnCerrar2)
+        Me.Panel32.Controls.Add(Me.btnMinimizar2)
+        Me.Panel32.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel32.Location = New System.Drawing.Point(0, 0)
+        Me.Panel32.Name = "Panel32"
+        Me.Panel32.Size = New System.Drawing.Size(1061, 53)
+        Me.Panel32.TabIndex = 27
+        '
+        'lblMovimiento
+        '
+        Me.lblMovimiento.Font = New System.Drawing.Font("Century Gothic", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblMovimiento.ForeColor = System.Drawing.Color.White
+        Me.lblMovimiento.Location = New System.Drawing.Point(59, 0)
+        Me.lblMovimiento.Name = "lblMovimiento"
+        Me.lblMovimiento.Size = New System.Drawing.Size(890, 53)
+        Me.lblMovimiento.TabIndex = 0
+        Me.lblMovimiento.Text = "OFFSHORE"
+        Me.lblMovimiento.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'picLogoTelsaRex
+        '
+        Me.picLogoTelsaRex.Location = New System.Drawing.Point(10, 5)
+        Me.picLogoTelsaRex.Name = "picLogoTelsaRex"
+        Me.picLogoTelsaRex.Size = New System.Drawing.Size(43, 43)
+        Me.picLogoTelsaRex.TabIndex = 1
+        Me.picLogoTelsaRex.TabStop = False
+        '
+        'btnCerrar2
+        '
+        Me.btnCerrar2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnCerrar2.ForeColor = System.Drawing.Color.White
+        Me.btnCerrar2.Location = New System.Drawing.Point(1006, 8)
+        Me.btnCerrar2.Name = "btnCerrar2"
+        Me.btnCerrar2.Size = New System.Drawing.Size(45, 37)
+        Me.btnCerrar2.TabIndex = 3
+        Me.btnCerrar2.Text = "X"
+        '
+        'btnMinimizar2
+        '
+        Me.btnMinimizar2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnMinimizar2.ForeColor = System.Drawing.Color.White
+        Me.btnMinimizar2.Location = New System.Drawing.Point(955, 8)
+        Me.btnMinimizar2.Name = "btnMinimizar2"
+        Me.btnMinimizar2.Size = New System.Drawing.Size(45, 37)
+        Me.btnMinimizar2.TabIndex = 2
+        Me.btnMinimizar2.Text = "_"
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.rbnCloseEntrada1)
+        Me.GroupBox1.Controls.Add(Me.rbnOpenEntrada1)
+        Me.GroupBox1.Controls.Add(Me.Label1)
+        Me.GroupBox1.Controls.Add(Me.Label2)
+        Me.GroupBox1.Controls.Add(Me.Label3)
+        Me.GroupBox1.Controls.Add(Me.nudTempoEntrada1)
+        Me.GroupBox1.Controls.Add(Me.nudRemaEntrada1)
+        Me.GroupBox1.Controls.Add(Me.cmbTipoEntrada1)
+        Me.GroupBox1.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(74, Byte), Integer), CType(CType(108, Byte), Integer))
+        Me.GroupBox1.Location = New System.Drawing.Point(14, 6)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(240, 144)
+        Me.GroupBox1.TabIndex = 21
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "Input 1"
+        '
+        'rbnCloseEntrada1
+        '
+        Me.rbnCloseEntrada1.AutoSize = True
+        Me.rbnCloseEntrada1.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.rbnCloseEntrada1.Location = New System.Drawing.Point(136, 114)
+        Me.rbnCloseEntrada1.Name = "rbnCloseEntrada1"
+        Me.rbnCloseEntrada1.Size = New System.Drawing.Size(58, 24)
+        Me.rbnCloseEntrada1.TabIndex = 21
+        Me.rbnCloseEntrada1.Text = "N.C."
+        Me.rbnCloseEntrada1.UseVisualStyleBackColor = True
+        '
+        'rbnOpenEntrada1
+        '
+        Me.rbnOpenEntrada1.AutoSize = True
+        Me.rbnOpenEntrada1.Checked = True
+        Me.rbnOpenEntrada1.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.rbnOpenEntrada1.Location = New System.Drawing.Point(43, 114)
+        Me.rbnOpenEntrada1.Name = "rbnOpenEntrada1"
+        Me.rbnOpenEntrada1.Size = New System.Drawing.Size(59, 24)
+        Me.rbnOpenEntrada1.TabIndex = 21
+        Me.rbnOpenEntrada1.TabStop = True
+        Me.rbnOpenEntrada1.Text = "N.O."
+        Me.rbnOpenEntrada1.UseVisualStyleBackColor = True
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(6, 56)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(72, 20)
+        Me.Label1.TabIndex = 18
+        Me.Label1.Text = "Timing (s)"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(6, 85)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(138, 20)
+        Me.Label2.TabIndex = 18
+        Me.Label2.Text = "Remanence (min)"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(6, 25)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(42, 20)
+        Me.Label3.TabIndex = 18
+        Me.Label3.Text = "Type"
+        '
+        'nudTempoEntrada1
+        '
+        Me.nudTempoEntrada1.DecimalPlaces = 1
+        Me.nudTempoEntrada1.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.nudTempoEntrada1.Location = New System.Drawing.Point(150, 53)
+        Me.nudTempoEntrada1.Maximum = New Decimal(New Integer() {65535, 0, 0, 65536})
+        Me.nudTempoEntrada1.Name = "nudTempoEntrada1"
+        Me.nudTempoEntrada1.Size = New System.Drawing.Size(76, 26)
+        Me.nudTempoEntrada1.TabIndex = 20
+        '
+        'nudRemaEntrada1
+        '
+        Me.nudRemaEntrada1.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.nudRemaEntrada1.Location = New System.Drawing.Point(150, 82)
+        Me.nudRemaEntrada1.Maximum = New Decimal(New Integer() {256, 0, 0, 0})
+        Me.nudRemaEntrada1.Name = "nudRemaEntrada1"
+        Me.nudRemaEntrada1.Size = New System.Drawing.Size(76, 26)
+        Me.nudRemaEntrada1.TabIndex = 20
+        '
+        'cmbTipoEntrada1
+        '
+        Me.cmbTipoEntrada1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbTipoEntrada1.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmbTipoEntrada1.FormattingEnabled = True
+        Me.cmbTipoEntrada1.Items.AddRange(New Object() {"Disabled", "Monostable", "Bistable"})
+        Me.cmbTipoEntrada1.Location = New System.Drawing.Point(104, 21)
+        Me.cmbTipoEntrada1.Name = "cmbTipoEntrada1"
+        Me.cmbTipoEntrada1.Size = New System.Drawing.Size(122, 28)
+        Me.cmbTipoEntrada1.TabIndex = 19
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.rbnCloseSalida1)
+        Me.GroupBox2.Controls.Add(Me.rbnOpenSalida1)
+        Me.GroupBox2.Controls.Add(Me.Label4)
+        Me.GroupBox2.Controls.Add(Me.nudTiempoSalida1)
+        Me.GroupBox2.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(74, Byte), Integer), CType(CType(108, Byte), Integer))
+        Me.GroupBox2.Location = New System.Drawing.Point(25, 33)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(240, 108)
+        Me.GroupBox2.TabIndex = 21
+        Me.GroupBox2.TabStop = False
+        Me.GroupBox2.Text = "Output 1"
+        '
+        'rbnCloseSalida1
+        '
+        Me.rbnCloseSalida1.AutoSize = True
+        Me.rbnCloseSalida1.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.rbnCloseSalida1.Location = New System.Drawing.Point(128, 76)
+        Me.rbnCloseSalida1.Name = "rbnCloseSalida1"
+        Me.rbnCloseSalida1.Size = New System.Drawing.Size(58, 24)
+        Me.rbnCloseSalida1.TabIndex = 21
+        Me.rbnCloseSalida1.TabStop = True
+        Me.rbnCloseSalida1.Text = "N.C."
+        Me.rbnCloseSalida1.UseVisualStyleBackColor = True
+        '
+        'rbnOpenSalida1
+        '
+        Me.rbnOpenSalida1.AutoSize = True
+        Me.rbnOpenSalida1.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.rbnOpenSalida1.Location = New System.Drawing.Point(35, 76)
+        Me.rbnOpenSalida1.Name = "rbnOpenSalida1"
+        Me.rbnOpenSalida1.Size = New System.Drawing.Size(59, 24)
+        Me.rbnOpenSalida1.TabIndex = 21
+        Me.rbnOpenSalida1.TabStop = True
+        Me.rbnOpenSalida1.Text = "N.O."
+        Me.rbnOpenSalida1.UseVisualStyleBackColor = True
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.Location = New System.Drawing.Point(6, 36)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(140, 20)
+        Me.Label4.TabIndex = 18
+        Me.Label4.Text = "Activation time (s)"
+        '
+        'nudTiempoSalida1
+        '
+        Me.nudTiempoSalida1.DecimalPlaces = 1
+        Me.nudTiempoSalida1.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.nudTiempoSalida1.Location = New System.Drawing.Point(150, 33)
+        Me.nudTiempoSalida1.Maximum = New Decimal(New Integer() {65535, 0, 0, 65536})
+        Me.nudTiempoSalida1.Name = "nudTiempoSalida1"
+        Me.nudTiempoSalida1.Size = New System.Drawing.Size(76, 26)
+        Me.nudTiempoSalida1.TabIndex = 20
+        '
+        'GroupBox3
+        '
+        Me.GroupBox3.Controls.Add(Me.nudOffsetV5)
+        Me.GroupBox3.Controls.Add(Me.nudFactorV5)
+        Me.GroupBox3.Controls.Add(Me.Label5)
+        Me.GroupBox3.Controls.Add(Me.Label6)
+        Me.GroupBox3.Controls.Add(Me.nudUmbralMinV5)
+        Me.GroupBox3.Controls.Add(Me.nudUmbralMaxV5)
+        Me.GroupBox3.Controls.Add(Me.Label107)
+        Me.GroupBox3.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(74, Byte), Integer), CType(CType(108, Byte), Integer))
+        Me.GroupBox3.Location = New System.Drawing.Point(14, 157)
+        Me.GroupBox3.Name = "GroupBox3"
+        Me.GroupBox3.Size = New System.Drawing.Size(240, 144)
+        Me.GroupBox3.TabIndex = 21
+        Me.GroupBox3.TabStop = False
+        Me.GroupBox3.Text = "Voltage V5"
+        '
+        'nudOffsetV5
+        '
+        Me.nudOffsetV5.DecimalPlaces = 2
+        Me.nudOffsetV5.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.nudOffsetV5.Location = New System.Drawing.Point(174, 100)
+        Me.nudOffsetV5.Maximum = New Decimal(New Integer() {1569325055, 23283064, 0, 131072})
+        Me.nudOffsetV5.Minimum = New Decimal(New Integer() {1569325055, 23283064, 0, -2147352576})
+        Me.nudOffsetV5.Name = "nudOffsetV5"
+        Me.nudOffsetV5.Size = New System.Drawing.Size(60, 26)
+        Me.nudOffsetV5.TabIndex = 23
+        '
+        'nudFactorV5
+        '
+        Me.nudFactorV5.DecimalPlaces = 2
+        Me.nudFactorV5.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.nudFactorV5.Location = New System.Drawing.Point(99, 100)
+        Me.nudFactorV5.Maximum = New Decimal(New Integer() {1569325055, 23283064, 0, 131072})
+        Me.nudFactorV5.Name = "nudFactorV5"
+        Me.nudFactorV5.Size = New System.Drawing.Size(60, 26)
+        Me.nudFactorV5.TabIndex = 24
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label5.Location = New System.Drawing.Point(2, 71)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(132, 20)
+        Me.Label5.TabIndex = 18
+        Me.Label5.Text = "Disable alarm (V)"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label6.Location = New System.Drawing.Point(2, 39)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(129, 20)
+        Me.Label6.TabIndex = 18
+        Me.Label6.Text = "Enable alarm (V)"
+        '
+        'nudUmbralMinV5
+        '
+        Me.nudUmbralMinV5.DecimalPlaces = 2
+        Me.nudUmbralMinV5.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.nudUmbralMinV5.Location = New System.Drawing.Point(174, 68)
+        Me.nudUmbralMinV5.Maximum = New Decimal(New Integer() {9999, 0, 0, 131072})
+        Me.nudUmbralMinV5.Name = "nudUmbralMinV5"
+        Me.nudUmbralMinV5.Size = New System.Drawing.Size(60, 26)
+        Me.nudUmbralMinV5.TabIndex = 20
+        '
+        'nudUmbralMaxV5
+        '
+        Me.nudUmbralMaxV5.DecimalPlaces = 2
+        Me.nudUmbralMaxV5.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.nudUmbralMaxV5.Location = New System.Drawing.Point(174, 36)
+        Me.nudUmbralMaxV5.Maximum = New Decimal(New Integer() {9999, 0, 0, 131072})
+        Me.nudUmbralMaxV5.Name = "nudUmbralMaxV5"
+        Me.nudUmbralMaxV5.Size = New System.Drawing.Size(60, 26)
+        Me.nudUmbralMaxV5.TabIndex = 20
+        '
+        'Label107
+        '
+        Me.Label107.AutoSize = True
+        Me.Label107.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label107.Location = New System.Drawing.Point(2, 103)
+        Me.Label107.Name = "Label107"
+        Me.Label107.Size = New System.Drawing.Size(173, 20)
+        Me.Label107.TabIndex = 22
+        Me.Label107.Text = "Setting: V5 x                 +"
+        '
+        'GroupBox4
+        '
+        Me.GroupBox4.Controls.Add(Me.rbnCloseEntrada4)
+        Me.GroupBox4.Controls.Add(Me.rbnOpenEntrada4)
+        Me.GroupBox4.Controls.Add(Me.Label7)
+        Me.GroupBox4.Controls.Add(Me.Label8)
+        Me.GroupBox4.Controls.Add(Me.Label9)
+        Me.GroupBox4.Controls.Add(Me.nudTempoEntrada4)
+        Me.GroupBox4.Controls.Add(Me.nudRemaEntrada4)
+        Me.GroupBox4.Controls.Add(Me.cmbTipoEntrada4)
+        Me.GroupBox4.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(74, Byte), Integer), CType(CType(108, Byte), Integer))
+        Me.GroupBox4.Location = New System.Drawing.Point(782, 6)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(240, 144)
+        Me.GroupBox4.TabIndex = 21
+        Me.GroupBox4.TabStop = False
+        Me.GroupBox4.Text = "Input 4"
+        '
+        'rbnCloseEntrada4
+        '
+        Me.rbnCloseEntrada4.AutoSize = True
+        Me.rbnCloseEntrada4.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.rbnCloseEntrada4.Location = New System.Drawing.Point(136, 114)
+        Me.rbnCloseEntrada4.Name = "rbnCloseEntrada4"
+        Me.rbnCloseEntrada4.Size = New System.Drawing.Size(58, 24)
+        Me.rbnCloseEntrada4.TabIndex = 21
+        Me.rbnCloseEntrada4.Text = "N.C."
+        Me.rbnCloseEntrada4.UseVisualStyleBackColor = True
+        '
+        'rbnOpenEntrada4
+        '
+        Me.rbnOpenEntrada4.AutoSize = True
+        Me.rbnOpenEntrada4.Checked = True
+        Me.rbnOpenEntrada4.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.rbnOpenEntrada4.Location = New System.Drawing.Point(43, 114)
+        Me.rbnOpenEntrada4.Name = "rbnOpenEntrada4"
+        Me.rbnOpenEntrada4.Size = New System.Drawing.Size(59, 24)
+        Me.rbnOpenEntrada4.TabIndex = 21
+        Me.rbnOpenEntrada4.TabStop = True
+        Me.rbnOpenEntrada4.Text = "N.O."
+        Me.rbnOpenEntrada4.UseVisualStyleBackColor = True
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label7.Location = New System.Drawing.Point(6, 56)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(72, 20)
+        Me.Label7.TabIndex = 18
+        Me.Label7.Text = "Timing (s)"
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label8.Location = New System.Drawing.Point(6, 85)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(138, 20)
+        Me.Label8.TabIndex = 18
+        Me.Label8.Text = "Remanence (min)"
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label9.Location = New System.Drawing.Point(6, 25)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(42, 20)
+        Me.Label9.TabIndex = 18
+        Me.Label9.Text = "Type"
+        '
+        'nudTempoEntrada4
+        '
+        Me.nudTempoEntrada4.DecimalPlaces = 1
+        Me.nudTempoEntrada4.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.nudTempoEntrada4.Location = New System.Drawing.Point(150, 53)
+        Me.nudTempoEntrada4.Maximum = New Decimal(New Integer() {65535, 0, 0, 65536})
+        Me.nudTempoEntrada4.Name = "nudTempoEntrada4"
+        Me.nudTempoEntrada4.Size = New System.Drawing.Size(76, 26)
+        Me.nudTempoEntrada4.TabIndex = 20
+        '
+        'nudRemaEntrada4
+        '
+        Me.nudRemaEntrada4.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.nudRemaEntrada4.Location = New System.Drawing.Point(150, 82)
+        Me.nudRemaEntrada4.Maximum = New Decimal(New Integer() {256, 0, 0, 0})
+        Me.nudRemaEntrada4.Name = "nudRemaEntrada4"
+        Me.nudRemaEntrada4.Size = New System.Drawing.Size(76, 26)
+        Me.nudRemaEntrada4.TabIndex = 20
+        '
+        'cmbTipoEntrada4
+        '
+        Me.cmbTipoEntrada4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbTipoEntrada4.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmbTipoEntrada4.FormattingEnabled = True
+        Me.cmbTipoEntrada4.Items.AddRange(New Object() {"Disabled", "Monostable", "Bistable"})
+        Me.cmbTipoEntrada4.Location = New System.Drawing.Point(104, 21)
+        Me.cmbTipoEntrada4.Name = "cmbTipoEntrada4"
+        Me.cmbTipoEntrada4.Size = New System.Drawing.Size(122, 28)
+        Me.cmbTipoEntrada4.TabIndex = 19
+        '
+        'GroupBox5
+        '
+        Me.GroupBox5.Controls.Add(Me.rbnCloseEntrada6)
+        Me.GroupBox5.Controls.Add(Me.rbnOpenEntrada6)
+        Me.GroupBox5.Controls.Add(Me.Label10)
+        Me.GroupBox5.Controls.Add(Me.Label11)
+        Me.GroupBox5.Controls.Add(Me.Label12)
+        Me.GroupBox5.Controls.Add(Me.nudTempoEntrada6)
+        Me.GroupBox5.Controls.Add(Me.nudRemaEntrada6)
+        Me.GroupBox5.Controls.Add(Me.cmbTipoEntrada6)
+        Me.GroupBox5.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(74, Byte), Integer), CType(CType(108, Byte), Integer))
+        Me.GroupBox5.Location = New System.Drawing.Point(270, 157)
+        Me.GroupBox5.Name = "GroupBox5"
+        Me.GroupBox5.Size = New System.Drawing.Size(240, 144)
+        Me.GroupBox5.TabIndex = 21
+        Me.GroupBox5.TabStop = False
+        Me.GroupBox5.Text = "Input 6"
+        '
+        'rbnCloseEntrada6
+        '
+        Me.rbnCloseEntrada6.AutoSize = True
+        Me.rbnCloseEntrada6.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.rbnCloseEntrada6.Location = New System.Drawing.Point(136, 114)
+        Me.rbnCloseEntrada6.Name = "rbnCloseEntrada6"
+        Me.rbnCloseEntrada6.Size = New System.Drawing.Size(58, 24)
+        Me.rbnCloseEntrada6.TabIndex = 21
+        Me.rbnCloseEntrada6.Text = "N.C."
+        Me.rbnCloseEntrada6.UseVisualStyleBackColor = True
+        '
+        'rbnOpenEntrada6
+        '
+        Me.rbnOpenEntrada6.AutoSize = True
+        Me.rbnOpenEntrada6.Checked = True
+        Me.rbnOpenEntrada6.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.rbnOpenEntrada6.Location = New System.Drawing.Point(43, 114)
+        Me.rbnOpenEntrada6.Name = "rbnOpenEntrada6"
+        Me.rbnOpenEntrada6.Size = New System.Drawing.Size(59, 24)
+        Me.rbnOpenEntrada6.TabIndex = 21
+        Me.rbnOpenEntrada6.TabStop = True
+        Me.rbnOpenEntrada6.Text = "N.O."
+        Me.rbnOpenEntrada6.UseVisualStyleBackColor = True
+    End Sub
+
     'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
     'Se puede modificar usando el Diseñador de Windows Forms.  
     'No lo modifique con el editor de código.
