@@ -1,0 +1,36 @@
+Public Class FormTests
+
+    <Fact>
+    Sub Start_opens_the_whole_window()
+        Using u As New Unidad(), f = Abrir()
+            Assert.Contains(Unidad.Puerto, f.cmbPuertosCom.Items.Cast(Of String))
+            Assert.Equal("OFFSHORE", f.lblMovimiento.Text)
+            Assert.Equal(FormBorderStyle.None, f.FormBorderStyle)
+            Assert.NotNull(f.Icon)
+            Dim paginas = f.TabControl1.TabPages.Cast(Of TabPage)()
+            Assert.Equal({"INPUTS", "OUTPUTS", "ANALOG INPUTS"}, paginas.Select(Function(p) p.Text.Trim()))
+            Assert.Equal({16, 17, 16}, paginas.Select(Function(p) p.Controls.OfType(Of GroupBox).Count()))
+            Assert.All(Controles(f)(0).OfType(Of ComboBox), Sub(c) Assert.Equal("Disabled", c.Text))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Minimize_button_minimizes_the_window()
+        Using f = Abrir()
+            f.btnMinimizar2.PerformClick()
+            Dim limite = Now.AddSeconds(2)
+            While f.WindowState <> FormWindowState.Minimized AndAlso Now < limite
+                Application.DoEvents()
+            End While
+            Assert.Equal(FormWindowState.Minimized, f.WindowState)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Close_button_ends_the_window()
+        Dim f = Abrir()
+        f.btnCerrar2.PerformClick()
+        Assert.True(f.IsDisposed)
+    End Sub
+
+End Class
