@@ -33,9 +33,8 @@ Module Unit
     Private Function Responder(trama As String, archivo As String) As String
         Dim cuerpo As String = Split(trama, "*")(0).TrimStart("$"c)
         If Not trama.StartsWith("$") OrElse Not trama.EndsWith(Checksum(cuerpo)) Then Return Trama_Unidad("MMB,0")
-        If cuerpo.EndsWith("?") AndAlso Bloques.ContainsKey(cuerpo.TrimEnd("?"c)) Then
-            Return Trama_Unidad("MMB,1," & Bloques(cuerpo.TrimEnd("?"c)))
-        End If
+        Dim consulta As String = cuerpo.TrimEnd("?"c)
+        If cuerpo.EndsWith("?") AndAlso Bloques.ContainsKey(consulta) Then Return Trama_Unidad("MMB,1," & Bloques(consulta))
         If Not Guardar(cuerpo) Then Return Trama_Unidad("MMB,0")
         File.WriteAllLines(archivo, Bloques.Select(Function(b) "$" & b.Key & "," & b.Value))
         Return Trama_Unidad("MMB,1")
