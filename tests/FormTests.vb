@@ -27,6 +27,19 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Sub Dragging_the_title_bar_moves_the_window()
+        Using f = Abrir()
+            Dim antes = f.Location
+            Dim p = f.lblMovimiento.PointToScreen(New Point(5, 5))
+            Dim xdotool = Process.Start("xdotool", String.Format("mousemove {0} {1} mousedown 1 sleep 0.5 mousemove {2} {3} sleep 0.5 mouseup 1 sleep 0.5", p.X, p.Y, p.X + 100, p.Y + 56))
+            While Not xdotool.HasExited
+                Application.DoEvents()
+            End While
+            Assert.Equal(antes + New Size(100, 56), f.Location)
+        End Using
+    End Sub
+
+    <Fact>
     Sub Close_button_ends_the_window()
         Dim f = Abrir()
         f.btnCerrar2.PerformClick()
