@@ -82,7 +82,8 @@ Partial Public Class frmMain
 
     Public Function EnviarTrama_EsperarRespuesta(Trama As String) As String
 
-        ' Any error, including a ReadTo timeout, jumps to L0 and ends the remaining attempts.
+        ' Any error jumps to L0 and ends the remaining attempts, except a ReadTo timeout, which goes
+        ' on to the next attempt.
         On Error GoTo L0
 
         Dim Intentos As Byte = 3
@@ -99,8 +100,7 @@ Partial Public Class frmMain
         For t = 1 To Intentos
 
             Console.WriteLine(t & "/" & Intentos & " Envio trama: " & Trama)
-            ' Cleared before each send, so a timeout returns an empty string rather than an
-            ' earlier reply.
+            ' Cleared before each send, so a timeout leaves no earlier reply to validate.
             cadenaRespuesta = ""
 
             ComActivo.WriteLine(Trama)
@@ -121,12 +121,12 @@ Partial Public Class frmMain
             System.Windows.Forms.Application.DoEvents()
         Next
 
-        ' After three failed checksums the last unverified reply is still returned, so callers
-        ' must validate it.
-        Return cadenaRespuesta
+        ' After three failed checksums no unverified reply is returned.
+        Return ""
 
 L0:
         Console.WriteLine(Trama & ". Error: " & Err.Number & " ==> " & Err.Description)
+        If TypeOf Err.GetException() Is TimeoutException Then Resume Next
         Return cadenaRespuesta
 
     End Function
@@ -205,6 +205,9 @@ L0:
 
         Catch ex As Exception
             pbarEstado.Visible = False
+            btnLeer.Enabled = True
+            btnEscribir.Enabled = True
+            Me.Cursor = Cursors.Default
             DesconectarCom()
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
