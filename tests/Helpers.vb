@@ -50,6 +50,14 @@ Friend Module Helpers
         Return {din.ToArray(), dout.ToArray(), analog.ToArray()}
     End Function
 
+    ' The unit's reply to a query, carrying campos, with its checksum.
+    Function Respuesta(campos As String()) As String
+        Dim cuerpo = "$MMB,1," & String.Join(",", campos)
+        Using f As New frmMain()
+            Return cuerpo & f.Calcular_ChecksumNMEA(cuerpo)
+        End Using
+    End Function
+
     Function Valor(c As Control) As String
         If TypeOf c Is ComboBox Then Return CStr(CType(c, ComboBox).SelectedIndex)
         If TypeOf c Is RadioButton Then Return If(CType(c, RadioButton).Checked, "0", "1")
@@ -77,10 +85,21 @@ Friend Class Unidad
     Private ReadOnly socat As Process
 
     Sub New(ParamArray tramas As String())
+        Me.New(tramas, False)
+    End Sub
+
+    ' With contestar, the port's other end answers each frame it gets with the next of lineas, as
+    ' it stands, in place of the stand-in; an empty line leaves its frame unanswered.
+    Sub New(lineas As String(), contestar As Boolean)
         File.Delete(Archivo)
-        If tramas.Length > 0 Then File.WriteAllLines(Archivo, tramas)
+        If lineas.Length > 0 Then File.WriteAllLines(Archivo, lineas)
         Dim raiz = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../.."))
-        socat = Process.Start("bash", Path.Combine(raiz, "stubs/serial-port.sh") & " " & Archivo)
+        Dim inicio As New ProcessStartInfo("bash", Path.Combine(raiz, "stubs/serial-port.sh") & " " & Archivo) With {.UseShellExecute = False}
+        If contestar Then
+            inicio = New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & Puerto & " ""SYSTEM:eval $CONTESTAR""") With {.UseShellExecute = False}
+            inicio.EnvironmentVariables("CONTESTAR") = "exec 3<" & Archivo & "; while read t; do read r <&3 && test ""$r"" && printf '%s\r\n' ""$r""; done"
+        End If
+        socat = Process.Start(inicio)
         Dim limite = Now.AddSeconds(10)
         While Not File.Exists(Puerto) AndAlso Now < limite
             Threading.Thread.Sleep(50)

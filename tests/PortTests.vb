@@ -35,11 +35,14 @@ Public Class PortTests
     <Fact>
     Sub Read_device_fills_the_three_tabs()
         Dim valores = Campos()
-        Using u As New Unidad(Tramas(valores)), f = Abrir()
-            f.cmbPuertosCom.SelectedItem = Unidad.Puerto
-            Assert.Equal({""}, Avisos(Sub() f.btnLeer.PerformClick()))
-            Assert.Equal(valores, Controles(f).Select(Function(b) b.Select(AddressOf Valor).ToArray()))
-        End Using
+        ' The second unit leaves the first request unanswered, so it is asked again.
+        For Each conectar In New Func(Of Unidad)() {Function() New Unidad(Tramas(valores)), Function() New Unidad({"", Respuesta(valores(0)), Respuesta(valores(1)), Respuesta(valores(2))}, True)}
+            Using u = conectar(), f = Abrir()
+                f.cmbPuertosCom.SelectedItem = Unidad.Puerto
+                Assert.Equal({""}, Avisos(Sub() f.btnLeer.PerformClick()))
+                Assert.Equal(valores, Controles(f).Select(Function(b) b.Select(AddressOf Valor).ToArray()))
+            End Using
+        Next
     End Sub
 
     <Fact>
@@ -68,6 +71,12 @@ Public Class PortTests
             Dim corta As Boolean = True
             Assert.Equal({"Error"}, Avisos(Sub() corta = f.Procesar_Lectura("$MMB,1,0", 0)))
             Assert.False(corta)
+        End Using
+        ' A reply whose checksum never matches is not taken.
+        Using u As New Unidad(Enumerable.Repeat(Respuesta(Campos()(0)).Replace("$MMB,1,1,", "$MMB,1,2,"), 9).ToArray(), True), f = Abrir()
+            f.cmbPuertosCom.SelectedItem = Unidad.Puerto
+            Assert.Equal({"Error"}, Avisos(Sub() f.btnLeer.PerformClick()))
+            Assert.Equal("0", Valor(f.cmbTipoEntrada1))
         End Using
     End Sub
 
