@@ -66,9 +66,9 @@ Partial Public Class frmMain
             Dim nuevoCheckSum As String = Calcular_ChecksumNMEA(cadenaSinChecksum)
             ' The compared part includes the "*", so any text after the two hex digits makes the
             ' check fail.
-            Dim ChekSumTrama As String = trama.Substring(trama.IndexOf("*"))
+            Dim ChecksumTrama As String = trama.Substring(trama.IndexOf("*"))
 
-            If UCase(nuevoCheckSum) = UCase(ChekSumTrama) Then
+            If UCase(nuevoCheckSum) = UCase(ChecksumTrama) Then
                 Return True
             Else
                 Return False

@@ -10,7 +10,7 @@ Partial Public Class frmMain
             Dim trama() As String
             ' Starts at 0 and rises by at most one per line, so it never exceeds the number of
             ' lines.
-            Dim BorradoLecturaTotal As Byte
+            Dim ErroresEscritura As Byte
 
             ' The upper bound is 2, so this holds three lines. Adding a command means raising the
             ' bound, and the progress bar follows trama.Length.
@@ -77,15 +77,15 @@ Partial Public Class frmMain
                     valores = Split(respuesta, ",")
                     'Se comprueba q el comando haya sido recibido correctamente
                     If (valores.Length < 2) Then
-                        BorradoLecturaTotal += 1
+                        ErroresEscritura += 1
                     Else
                         ' Only a first field "$MMB" with a second field "1" counts as accepted.
                         If Not (valores(0) = "$MMB" And valores(1) = "1") Then
-                            BorradoLecturaTotal += 1
+                            ErroresEscritura += 1
                         End If
                     End If
                 Else
-                    BorradoLecturaTotal += 1
+                    ErroresEscritura += 1
                 End If
             Next
 
@@ -97,8 +97,8 @@ Partial Public Class frmMain
             Me.Cursor = Cursors.Default
             btnEscribir.Enabled = True
             btnLeer.Enabled = True
-            If (BorradoLecturaTotal > 0) Then
-                MsgBox(BorradoLecturaTotal & " device write failures", MsgBoxStyle.Critical, "Error")
+            If (ErroresEscritura > 0) Then
+                MsgBox(ErroresEscritura & " device write failures", MsgBoxStyle.Critical, "Error")
             Else
                 MsgBox("Write correct ", MsgBoxStyle.Information, "")
             End If
