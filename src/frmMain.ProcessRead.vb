@@ -406,10 +406,9 @@ Partial Public Class frmMain
 
         Try
             ' The check always uses 38400 baud.
-            Dim Resultado As Boolean = ConectarCom(38400)
             ' A False result is reported to the user as the port being taken by another
             ' application. No other cause is told apart.
-            If Resultado = False Then
+            If Not ConectarCom(38400) Then
                 MsgBox("The selected port is occupied by another application", MsgBoxStyle.Information, "")
             Else
                 ' When the check succeeds the port is given back straight away, so selecting a
