@@ -15,7 +15,7 @@ Partial Public Class frmMain
             ' Any indice other than 0, 1 or 2 changes nothing and still returns True.
             Select Case indice
                 ' Input n uses four fields starting at 4*(n-1)+2: type, contact state, delay and
-                ' repeat count. For example, input 3 reads fields 10 to 13, and input 16 ends at
+                ' remanence. For example, input 3 reads fields 10 to 13, and input 16 ends at
                 ' field 65, so this frame needs at least 66 fields.
                 Case 0
                     ' Fields 0 and 1 are never read in any block; the data always starts at index
@@ -33,7 +33,7 @@ Partial Public Class frmMain
                     ' Maximum. Controls filled before that point keep their new values, so a
                     ' failure can leave the form partly updated.
                     nudTempoEntrada1.Value = CorreccionDecimal_EnCadena(Valor(4))
-                    ' The repeat count is assigned straight from the string without
+                    ' The remanence is assigned straight from the string without
                     ' CorreccionDecimal_EnCadena, so it goes through implicit conversion instead.
                     nudRemaEntrada1.Value = Valor(5)
                     '--------------
